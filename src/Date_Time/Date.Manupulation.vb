@@ -1,0 +1,136 @@
+Imports Persia
+
+Namespace Date_Time
+''' <summary>
+''' Provides date manupulation methods
+''' </summary>
+''' <remarks></remarks>
+Public Class MYDate
+    '''<summary>
+    '''Convert Persian Date To Date
+    '''</summary>
+    Public Shared Function CCDate(ByVal DateStr As String) As Date
+        Dim DateArr() As Integer
+        Dim Result As Date
+        ' Text is read by fixed position as yy/mm/dd, and 1300 is added to the year, so "99/01/15"
+        ' becomes 1399/1/15. Text that is not numeric in these positions makes CInt throw.
+        DateArr = {1300 + CInt(Strings.Left(DateStr, 2)), CInt(Strings.Mid(DateStr, 4, 2)), CInt(Strings.Right(DateStr, 2))}
+        Result = Calendar.ConvertToGregorian(DateArr(0), DateArr(1), DateArr(2))
+        Return Result
+    End Function
+
+    Public Shared Function AddToDate(ByVal DateStr As String, ByVal Days As Integer) As String
+        Dim inputDate As Date = CCDate(DateStr)
+        ' A negative Days value moves the date backwards.
+        Dim result As Date = DateAdd(Microsoft.VisualBasic.DateInterval.Day, Days, inputDate)
+        Return DateString(result)
+    End Function
+
+    Public Shared Function DateString(ByVal DS As Date, Optional ByVal Type As DateStringType = DateStringType.SimpleFormat) As String
+        Select Case Type
+            Case DateStringType.LongFormat
+                Return Calendar.ConvertToPersian(DS).Persian
+            Case DateStringType.WeekdayFormat
+                Return Calendar.ConvertToPersian(DS).Weekday
+            Case Else
+                Dim ArrF() As Integer = Calendar.ConvertToPersian(DS).ArrayType
+                ' Only Persian years 1300 to 1399 give a two-digit year. For example, 1405 gives
+                ' "105".
+                Return (ArrF(0) - 1300).ToString("00") & "/" & ArrF(1).ToString("00") & "/" & ArrF(2).ToString("00")
+        End Select
+    End Function
+
+    Enum DateStringType
+        SimpleFormat = 0
+        LongFormat = 1
+        WeekdayFormat = 2
+    End Enum
+
+    Public Shared Function OldShamsiDate(ByVal DS As Date) As String
+        ' Any error is skipped and execution continues with the next statement.
+        On Error Resume Next
+        Dim SDate As Date, temp As Integer, g_days_in_month As Integer, f_leap As Byte, Sy As Integer, Sm As Integer, Sd As Integer, days As Integer
+        Dim dFY2K As Date, dFY As Date, s_now As String
+        Sy = Year(DS)
+        Sm = Month(DS)
+        Sd = Microsoft.VisualBasic.DateAndTime.Day(DS)
+
+        SDate = Sy & "/" & Sm & "/" & Sd
+        dFY2K = CDate(Sy & "/01/01")
+
+        days = DateDiff(Microsoft.VisualBasic.DateInterval.Day, dFY2K, SDate)
+
+        Sy -= 1900
+        g_days_in_month = 287
+
+        temp = (Sy - 1) Mod 4
+        If (temp = 0) Then f_leap = 1
+
+        days += g_days_in_month + f_leap
+
+        Sy -= 22
+        days -= 1
+        If days > 365 Then
+            days = days - 365 - f_leap
+            Sy += 1
+        End If
+
+        ' The first six months have 31 days (6 × 31 = 186) and the rest have 30. For example, days
+        ' = 190 gives month 7 and day 5 after the final +1.
+        If days >= 186 Then
+            Sm = 6
+            days -= 186
+            Sm += Int(days / 30) + 1
+            days = days Mod 30
+        Else
+            Sm = Int(days / 31) + 1
+            days = days Mod 31
+        End If
+
+        days += 1
+        s_now = Format(Sy, "00") & "/" & Format(Sm, "00") & "/" & Format(days, "00")
+        Err.Clear()
+        Return s_now
+    End Function
+
+    Public Shared Function TodayDateString(ByVal Type As DateStringType)
+        Return DateString(Today.Date, Type)
+    End Function
+
+    Public Shared Function IsDate(ByVal DS As String, Optional ByVal RaiseError As Boolean = False) As Boolean
+        Try
+            Dim Thrd As Integer, Sec As Integer, Fst As Integer
+            Dim StrInput As String
+            StrInput = DS
+            ' Val returns 0 for non-numeric text, so that text fails the range checks below.
+            Thrd = Val(Strings.Mid(StrInput, 4, 2))
+            Sec = Val(Strings.Left(StrInput, 2))
+            Fst = Val(Strings.Right(StrInput, 2))
+            StrInput = Format(Sec, "00") & "/" & Format(Thrd, "00") & "/" & Format(Fst, "00")
+            If Fst <= 0 Or Fst > 31 Then Throw New Exception
+            ' Two-digit years of 60 or less are rejected.
+            If Sec <= 60 Then Throw New Exception
+            If (Thrd <= 0) Or (Thrd > 12) Then Throw New Exception
+            ' Months 7 to 12 allow at most 30 days.
+            If (Thrd > 6) And (Fst > 30) Then Throw New Exception
+            DS = StrInput
+            Return True
+        Catch Ex As Exception
+            If RaiseError Then
+                Throw New NotCorrectDateFormat
+            Else
+                Return False
+            End If
+        End Try
+    End Function
+
+
+End Class
+
+Public Class NotCorrectDateFormat
+    Inherits System.ApplicationException
+    Public Sub New()
+        MyBase.New(My.Resources.IncorectDate)
+    End Sub
+End Class
+End Namespace

@@ -6,6 +6,8 @@ Partial Friend Class Msgform
     Dim WithPictureSize, WithoutPictureSize As Size
 
     Private Sub Msgform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        WithPictureSize = Me.Size
+        WithoutPictureSize = New Size(Me.Width - PicBox.Width, Me.Height)
         If PicBox.Image Is Nothing Then
             Me.Size = WithoutPictureSize
             PicBox.Visible = False

@@ -70,7 +70,7 @@ Public Class MYDate
 
         Sy -= 22
         days -= 1
-        If days > 365 Then
+        If days > 364 + f_leap Then
             days = days - 365 - f_leap
             Sy += 1
         End If

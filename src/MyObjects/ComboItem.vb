@@ -11,18 +11,15 @@ Public Class ComboItem
         _Value = Value
     End Sub
 
-    Public ReadOnly Property Text() As String
-        Get
-            Return _Text
-        End Get
-    End Property
-
     Public ReadOnly Property Value() As Object
         Get
             Return _Value
         End Get
     End Property
 
+    ''' <summary>
+    ''' The text shown in the list.
+    ''' </summary>
     Public Overrides Function ToString() As String
         Return _Text
     End Function

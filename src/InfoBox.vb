@@ -13,6 +13,7 @@ Friend Class InfoBox
         FrmObeject.Text = Title
         FrmObeject.ListBox.DataSource = CollectionStr
         FrmObeject.ShowDialog()
+        FrmObeject.Dispose()
     End Sub
 
 End Class

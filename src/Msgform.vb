@@ -58,9 +58,8 @@ Partial Friend Class Msgform
                 B2Im = My.Resources.RepeatPic
 
                 MBins.B3Btn.Text = My.Resources.Ignor
-                ' The Ignore button reports Cancel, the same result Escape gives through
-                ' CancelButton.
-                MBins.B3Btn.DialogResult = DialogResult.Cancel
+                ' The Ignore button reports Ignore; Escape clicks it through CancelButton.
+                MBins.B3Btn.DialogResult = DialogResult.Ignore
                 B3Im = My.Resources.IgnorPic
 
                 MBins.CancelButton = MBins.B3Btn
@@ -134,13 +133,16 @@ Partial Friend Class Msgform
                 MBins.CancelButton = MBins.B3Btn
         End Select
 
-        ' Fallback default button, kept only when the default-button bits match no case below.
+        ' Fallback default button, kept when the default-button bits match no case below or the
+        ' first button is hidden.
         MBins.AcceptButton = IIf(MBins.B1Btn.Enabled, MBins.B1Btn, MBins.B2Btn)
 
         Select Case CInt(Buttons) And 896
             Case 0
-                MBins.B1Btn.TabIndex = 0
-                MBins.AcceptButton = MBins.B1Btn
+                If MBins.B1Btn.Enabled Then
+                    MBins.B1Btn.TabIndex = 0
+                    MBins.AcceptButton = MBins.B1Btn
+                End If
 
             ' With a two-button style B2 is hidden, so DefaultButton2 moves to B3, the second
             ' visible button.
@@ -189,7 +191,8 @@ Partial Friend Class Msgform
         MBins.Text = Title
         ' DialogResult and MsgBoxResult share numeric values for OK through No, so the cast keeps
         ' the clicked button's meaning.
-        Return CType(MBins.ShowDialog, MsgBoxResult)
+        CustomShow = CType(MBins.ShowDialog, MsgBoxResult)
+        MBins.Dispose()
 
     End Function
 

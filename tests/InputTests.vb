@@ -72,15 +72,19 @@ Public Class InputTests
 
     <Fact>
     Public Sub GetOneDate_RefusesADateOutsideTheMask_ThenReturnsTheDateTyped()
-        Assert.Equal("99/12/01", Drive(Sub(Box)
+        Dim Taken As Boolean
+        Assert.Equal("05/09/24", Drive(Sub(Box)
                                            Dim DateBox As TextBox = Find(Of TextBox)(Box, "DateBox")
                                            Dim Ok As Button = Find(Of Button)(Box, "OkBtn")
                                            DateBox.Focus()
                                            DateBox.Text = "99/13/01"
                                            Ok.Focus()
                                            Assert.True(DateBox.Focused)
-                                           DateBox.Text = "99/12/01"
+                                           DateBox.Text = "05/09/24"
+                                           Ok.Focus()
+                                           Taken = Ok.Focused
                                            Ok.PerformClick()
                                        End Sub, Function() MyInput.GetOneDate("")))
+        Assert.True(Taken)
     End Sub
 End Class

@@ -6,6 +6,7 @@ Public Class MessageTests
     <InlineData(MsgBoxStyle.OkOnly, "B2Btn", "قبول", MsgBoxResult.Ok)>
     <InlineData(MsgBoxStyle.OkCancel, "B3Btn", "انصراف", MsgBoxResult.Cancel)>
     <InlineData(MsgBoxStyle.AbortRetryIgnore, "B1Btn", "ترک کردن", MsgBoxResult.Abort)>
+    <InlineData(MsgBoxStyle.AbortRetryIgnore, "B3Btn", "صرف نظر کردن", MsgBoxResult.Ignore)>
     <InlineData(MsgBoxStyle.YesNoCancel, "B2Btn", "خیر", MsgBoxResult.No)>
     <InlineData(MsgBoxStyle.YesNo, "B1Btn", "بلی", MsgBoxResult.Yes)>
     <InlineData(MsgBoxStyle.RetryCancel, "B1Btn", "تکرار", MsgBoxResult.Retry)>
@@ -17,13 +18,17 @@ Public Class MessageTests
     End Sub
 
     <Theory>
+    <InlineData(MsgBoxStyle.OkOnly, MsgBoxResult.Ok)>
     <InlineData(MsgBoxStyle.OkCancel, MsgBoxResult.Ok)>
     <InlineData(MsgBoxStyle.YesNoCancel Or MsgBoxStyle.DefaultButton2, MsgBoxResult.No)>
     <InlineData(MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, MsgBoxResult.No)>
     <InlineData(MsgBoxStyle.YesNoCancel Or MsgBoxStyle.DefaultButton3, MsgBoxResult.Cancel)>
     Public Sub MyMsgBox_EnterClicksTheDefaultButton(ByVal Buttons As MsgBoxStyle, ByVal Expected As MsgBoxResult)
         ' Enter clicks the form's AcceptButton.
-        Assert.Equal(Expected, Drive(Sub(Box) Box.AcceptButton.PerformClick(), Function() MyMsg.MyMsgBox("پیام", Buttons)))
+        Assert.Equal(Expected, Drive(Sub(Box)
+                                         Box.AcceptButton.PerformClick()
+                                         Assert.NotEqual(DialogResult.None, Box.DialogResult)
+                                     End Sub, Function() MyMsg.MyMsgBox("پیام", Buttons)))
     End Sub
 
     <Theory>

@@ -12,9 +12,11 @@ Public Class MYDate
     Public Shared Function CCDate(ByVal DateStr As String) As Date
         Dim DateArr() As Integer
         Dim Result As Date
-        ' Text is read by fixed position as yy/mm/dd, and 1300 is added to the year, so "99/01/15"
-        ' becomes 1399/1/15. Text that is not numeric in these positions makes CInt throw.
-        DateArr = {1300 + CInt(Strings.Left(DateStr, 2)), CInt(Strings.Mid(DateStr, 4, 2)), CInt(Strings.Right(DateStr, 2))}
+        ' Text is read by fixed position as yy/mm/dd. Years above 60 are 1361 to 1399 and the rest
+        ' 1400 to 1460, so "99/01/15" becomes 1399/1/15 and "05/01/15" 1405/1/15. Text that is not
+        ' numeric in these positions makes CInt throw.
+        DateArr = {CInt(Strings.Left(DateStr, 2)), CInt(Strings.Mid(DateStr, 4, 2)), CInt(Strings.Right(DateStr, 2))}
+        DateArr(0) += If(DateArr(0) > 60, 1300, 1400)
         Result = Calendar.ConvertToGregorian(DateArr(0), DateArr(1), DateArr(2))
         Return Result
     End Function
@@ -34,9 +36,9 @@ Public Class MYDate
                 Return Calendar.ConvertToPersian(DS).Weekday
             Case Else
                 Dim ArrF() As Integer = Calendar.ConvertToPersian(DS).ArrayType
-                ' Only Persian years 1300 to 1399 give a two-digit year. For example, 1405 gives
-                ' "105".
-                Return (ArrF(0) - 1300).ToString("00") & "/" & ArrF(1).ToString("00") & "/" & ArrF(2).ToString("00")
+                ' The year keeps its last two digits, as CCDate reads them: 1399 gives "99" and 1405
+                ' gives "05".
+                Return (ArrF(0) Mod 100).ToString("00") & "/" & ArrF(1).ToString("00") & "/" & ArrF(2).ToString("00")
         End Select
     End Function
 
@@ -88,7 +90,7 @@ Public Class MYDate
         End If
 
         days += 1
-        s_now = Format(Sy, "00") & "/" & Format(Sm, "00") & "/" & Format(days, "00")
+        s_now = Format(Sy Mod 100, "00") & "/" & Format(Sm, "00") & "/" & Format(days, "00")
         Err.Clear()
         Return s_now
     End Function
@@ -108,8 +110,8 @@ Public Class MYDate
             Fst = Val(Strings.Right(StrInput, 2))
             StrInput = Format(Sec, "00") & "/" & Format(Thrd, "00") & "/" & Format(Fst, "00")
             If Fst <= 0 Or Fst > 31 Then Throw New Exception
-            ' Two-digit years of 60 or less are rejected.
-            If Sec <= 60 Then Throw New Exception
+            ' Every two-digit year is a year, as CCDate reads it; other text there is rejected.
+            If Not Strings.Left(DS, 2) Like "##" Then Throw New Exception
             If (Thrd <= 0) Or (Thrd > 12) Then Throw New Exception
             ' Months 7 to 12 allow at most 30 days.
             If (Thrd > 6) And (Fst > 30) Then Throw New Exception

@@ -101,20 +101,20 @@ Public Class MYDate
 
     Public Shared Function IsDate(ByVal DS As String, Optional ByVal RaiseError As Boolean = False) As Boolean
         Try
-            Dim Thrd As Integer, Sec As Integer, Fst As Integer
+            Dim Sm As Integer, Sy As Integer, Sd As Integer
             Dim StrInput As String
             StrInput = DS
             ' Val returns 0 for non-numeric text, so that text fails the range checks below.
-            Thrd = Val(Strings.Mid(StrInput, 4, 2))
-            Sec = Val(Strings.Left(StrInput, 2))
-            Fst = Val(Strings.Right(StrInput, 2))
-            StrInput = Format(Sec, "00") & "/" & Format(Thrd, "00") & "/" & Format(Fst, "00")
-            If Fst <= 0 Or Fst > 31 Then Throw New Exception
+            Sm = Val(Strings.Mid(StrInput, 4, 2))
+            Sy = Val(Strings.Left(StrInput, 2))
+            Sd = Val(Strings.Right(StrInput, 2))
+            StrInput = Format(Sy, "00") & "/" & Format(Sm, "00") & "/" & Format(Sd, "00")
+            If Sd <= 0 Or Sd > 31 Then Throw New Exception
             ' Every two-digit year is a year, as CCDate reads it; other text there is rejected.
             If Not Strings.Left(DS, 2) Like "##" Then Throw New Exception
-            If (Thrd <= 0) Or (Thrd > 12) Then Throw New Exception
+            If (Sm <= 0) Or (Sm > 12) Then Throw New Exception
             ' Months 7 to 12 allow at most 30 days.
-            If (Thrd > 6) And (Fst > 30) Then Throw New Exception
+            If (Sm > 6) And (Sd > 30) Then Throw New Exception
             DS = StrInput
             Return True
         Catch Ex As Exception

@@ -41,9 +41,6 @@ Partial Friend Class Msgform
     ''' </summary>
     Friend Overloads Shared Function CustomShow(ByVal Message As String, ByVal Buttons As Microsoft.VisualBasic.MsgBoxStyle, ByVal ExtraMessage As String, ByVal Title As String) As MsgBoxResult
         Dim MBins As New Msgform
-        Dim B1Im As Bitmap = Nothing
-        Dim B2Im As Bitmap = Nothing
-        Dim B3Im As Bitmap = Nothing
 
         ' The low four bits pick the button set. A value matching no case leaves the designer
         ' captions and no DialogResult on the buttons.
@@ -51,29 +48,29 @@ Partial Friend Class Msgform
             Case MsgBoxStyle.AbortRetryIgnore
                 MBins.B1Btn.Text = My.Resources.Abort
                 MBins.B1Btn.DialogResult = DialogResult.Abort
-                B1Im = My.Resources.CancelPic
+                MBins.B1Img = My.Resources.CancelPic
 
                 MBins.B2Btn.Text = My.Resources.Retry
                 MBins.B2Btn.DialogResult = DialogResult.Retry
-                B2Im = My.Resources.RepeatPic
+                MBins.B2Img = My.Resources.RepeatPic
 
                 MBins.B3Btn.Text = My.Resources.Ignor
                 ' The Ignore button reports Ignore; Escape clicks it through CancelButton.
                 MBins.B3Btn.DialogResult = DialogResult.Ignore
-                B3Im = My.Resources.IgnorPic
+                MBins.B3Img = My.Resources.IgnorPic
 
                 MBins.CancelButton = MBins.B3Btn
 
             Case MsgBoxStyle.OKCancel
                 MBins.B1Btn.Text = My.Resources.OK
                 MBins.B1Btn.DialogResult = DialogResult.OK
-                B1Im = My.Resources.CheckMarkPic
+                MBins.B1Img = My.Resources.CheckMarkPic
 
                 MBins.B2Btn.Visible = False
                 MBins.B2Btn.Enabled = False
 
                 MBins.B3Btn.Text = My.Resources.Cancel
-                B3Im = My.Resources.CancelPic
+                MBins.B3Img = My.Resources.CancelPic
                 MBins.B3Btn.DialogResult = DialogResult.Cancel
 
                 MBins.CancelButton = MBins.B3Btn
@@ -82,7 +79,7 @@ Partial Friend Class Msgform
             Case MsgBoxStyle.OkOnly
                 MBins.B2Btn.Text = My.Resources.OK
                 MBins.B2Btn.DialogResult = DialogResult.OK
-                B2Im = My.Resources.CheckMarkPic
+                MBins.B2Img = My.Resources.CheckMarkPic
 
                 MBins.B1Btn.Visible = False
                 MBins.B3Btn.Visible = False
@@ -93,42 +90,42 @@ Partial Friend Class Msgform
             Case MsgBoxStyle.RetryCancel
                 MBins.B1Btn.Text = My.Resources.Retry
                 MBins.B1Btn.DialogResult = DialogResult.Retry
-                B1Im = My.Resources.RepeatPic
+                MBins.B1Img = My.Resources.RepeatPic
 
                 MBins.B2Btn.Visible = False
                 MBins.B2Btn.Enabled = False
 
                 MBins.B3Btn.Text = My.Resources.Cancel
                 MBins.B3Btn.DialogResult = DialogResult.Cancel
-                B3Im = My.Resources.CancelPic
+                MBins.B3Img = My.Resources.CancelPic
 
                 MBins.CancelButton = MBins.B3Btn
             Case MsgBoxStyle.YesNo
                 MBins.B1Btn.Text = My.Resources.Yes
                 MBins.B1Btn.DialogResult = DialogResult.Yes
-                B1Im = My.Resources.CheckMarkPic
+                MBins.B1Img = My.Resources.CheckMarkPic
 
                 MBins.B2Btn.Visible = False
                 MBins.B2Btn.Enabled = False
 
                 MBins.B3Btn.Text = My.Resources.No
                 MBins.B3Btn.DialogResult = DialogResult.No
-                B3Im = My.Resources.NoImg
+                MBins.B3Img = My.Resources.NoImg
 
                 MBins.CancelButton = MBins.B3Btn
 
             Case MsgBoxStyle.YesNoCancel
                 MBins.B1Btn.Text = My.Resources.Yes
                 MBins.B1Btn.DialogResult = DialogResult.Yes
-                B1Im = My.Resources.CheckMarkPic
+                MBins.B1Img = My.Resources.CheckMarkPic
 
                 MBins.B2Btn.Text = My.Resources.No
                 MBins.B2Btn.DialogResult = DialogResult.No
-                B2Im = My.Resources.NoImg
+                MBins.B2Img = My.Resources.NoImg
 
                 MBins.B3Btn.Text = My.Resources.Cancel
                 MBins.B3Btn.DialogResult = DialogResult.Cancel
-                B3Im = My.Resources.CancelPic
+                MBins.B3Img = My.Resources.CancelPic
 
                 MBins.CancelButton = MBins.B3Btn
         End Select
@@ -184,9 +181,6 @@ Partial Friend Class Msgform
             MBins.AdvancePanel.Expanded = False
         End If
 
-        MBins.B1Img = B1Im
-        MBins.B2Img = B2Im
-        MBins.B3Img = B3Im
         MBins.MSGTextBox.Text = Message
         MBins.Text = Title
         ' DialogResult and MsgBoxResult share numeric values for OK through No, so the cast keeps

@@ -135,7 +135,7 @@ Partial Friend Class Msgform
         MBins.AcceptButton = IIf(MBins.B1Btn.Enabled, MBins.B1Btn, MBins.B2Btn)
 
         Select Case CInt(Buttons) And 896
-            Case 0
+            Case MsgBoxStyle.DefaultButton1
                 If MBins.B1Btn.Enabled Then
                     MBins.B1Btn.TabIndex = 0
                     MBins.AcceptButton = MBins.B1Btn

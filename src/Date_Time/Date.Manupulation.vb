@@ -11,14 +11,12 @@ Public Class MYDate
     '''</summary>
     Public Shared Function CCDate(ByVal DateStr As String) As Date
         Dim DateArr() As Integer
-        Dim Result As Date
         ' Text is read by fixed position as yy/mm/dd. Years above 60 are 1361 to 1399 and the rest
         ' 1400 to 1460, so "99/01/15" becomes 1399/1/15 and "05/01/15" 1405/1/15. Text that is not
         ' numeric in these positions makes CInt throw.
         DateArr = {CInt(Strings.Left(DateStr, 2)), CInt(Strings.Mid(DateStr, 4, 2)), CInt(Strings.Right(DateStr, 2))}
         DateArr(0) += If(DateArr(0) > 60, 1300, 1400)
-        Result = Calendar.ConvertToGregorian(DateArr(0), DateArr(1), DateArr(2))
-        Return Result
+        Return Calendar.ConvertToGregorian(DateArr(0), DateArr(1), DateArr(2))
     End Function
 
     Public Shared Function AddToDate(ByVal DateStr As String, ByVal Days As Integer) As String
@@ -51,8 +49,8 @@ Public Class MYDate
     Public Shared Function OldShamsiDate(ByVal DS As Date) As String
         ' Any error is skipped and execution continues with the next statement.
         On Error Resume Next
-        Dim SDate As Date, temp As Integer, g_days_in_month As Integer, f_leap As Byte, Sy As Integer, Sm As Integer, Sd As Integer, days As Integer
-        Dim dFY2K As Date, dFY As Date, s_now As String
+        Dim SDate As Date, g_days_in_month As Integer, f_leap As Byte, Sy As Integer, Sm As Integer, Sd As Integer, days As Integer
+        Dim dFY2K As Date, s_now As String
         Sy = Year(DS)
         Sm = Month(DS)
         Sd = Microsoft.VisualBasic.DateAndTime.Day(DS)
@@ -65,8 +63,7 @@ Public Class MYDate
         Sy -= 1900
         g_days_in_month = 287
 
-        temp = (Sy - 1) Mod 4
-        If (temp = 0) Then f_leap = 1
+        If (Sy - 1) Mod 4 = 0 Then f_leap = 1
 
         days += g_days_in_month + f_leap
 

@@ -13,8 +13,7 @@ Friend Class InputForm
 
     Public Shared Function MyInputBox(ByVal Message As String, ByVal DefaultValue As Object, ByVal CancelValue As Object, ByVal MaskFormat As String, Optional ByVal RepositoryItem As DevExpress.XtraEditors.Repository.RepositoryItem = Nothing) As Object
         Dim InputFom As New TalmeRel.InputForm
-        Dim Editor As Object
-        Editor = Nothing
+        Dim Editor As Object = Nothing
         InputFom.MsgLbl.Text = Message
         If Not RepositoryItem Is Nothing Then
             InputFom.LookUpEditor.Properties.Assign(RepositoryItem)
@@ -32,7 +31,7 @@ Friend Class InputForm
         End If
         Editor.Visible = True
         Editor.TabIndex = 0
-        Editor.focus()
+        Editor.Focus()
         InputFom.ShowDialog()
         If InputFom.DialogResult = DialogResult.OK Then
             MyInputBox = Editor.EditValue
@@ -51,7 +50,7 @@ Friend Class InputForm
         InputFom.ComboEditor.Focus()
         InputFom.ShowDialog()
         If InputFom.DialogResult = DialogResult.OK Then
-            MyInputBox = InputFom.ComboEditor.SelectedItem.value
+            MyInputBox = InputFom.ComboEditor.SelectedItem.Value
         Else
             MyInputBox = CancelValue
         End If

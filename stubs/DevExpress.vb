@@ -4,9 +4,7 @@
 
 Namespace DevExpress.Utils
     Public Enum HorzAlignment
-        [Default]
         Near
-        Center
         Far
     End Enum
 
